@@ -49,7 +49,7 @@ Friend Class FormMenu
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         QualeEsercizio = 4
         QuanteForme = 6
-        ' Exercises 4 and 5 use 21 places instead of 28.
+        ' Exercises 4 to 6 use 21 places instead of 28.
         QuantiPosti = 21
         FormEs1.Show()
     End Sub
@@ -63,7 +63,7 @@ Friend Class FormMenu
 
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        QualeEsercizio = 5
+        QualeEsercizio = 6
         QuanteForme = 6
         QuantiPosti = 21
         FormEs1.Show()
