@@ -80,14 +80,13 @@ Public Class ctrlFoglioDisegnoSimmetria
             SpecchioVerticale = m_SpecchioVerticale
         End Get
         Set(ByVal Stato As Boolean)
+            ' The count follows the flag: True adds 2 once, False takes it away.
+            If Stato <> m_SpecchioVerticale Then m_NumeroSpecchi += If(Stato, 2, -2)
             m_SpecchioVerticale = Stato
             If m_SpecchioVerticale = True Then
                 ' The guide line is painted into the bitmap itself, so it also appears in the
                 ' saved PNG until the next NuovoFoglio.
                 DisegnaSpecchioVerticale()
-                ' This only ever adds. Setting False leaves the count unchanged, and setting True
-                ' a second time adds 2 again. Only NuovoFoglio sets the count back to zero.
-                m_NumeroSpecchi += 2
             End If
         End Set
     End Property
@@ -106,9 +105,9 @@ Public Class ctrlFoglioDisegnoSimmetria
             SpecchioOrizzontale = m_SpecchioOrizzontale
         End Get
         Set(ByVal Stato As Boolean)
+            If Stato <> m_SpecchioOrizzontale Then m_NumeroSpecchi += If(Stato, 1, -1)
             m_SpecchioOrizzontale = Stato
             If m_SpecchioOrizzontale = True Then
-                m_NumeroSpecchi += 1
                 DisegnaSpecchioOrizzontale()
             End If
         End Set
@@ -128,9 +127,9 @@ Public Class ctrlFoglioDisegnoSimmetria
             SpecchioDiagonale1 = m_SpecchioDiagonale1
         End Get
         Set(ByVal Stato As Boolean)
+            If Stato <> m_SpecchioDiagonale1 Then m_NumeroSpecchi += If(Stato, 4, -4)
             m_SpecchioDiagonale1 = Stato
             If m_SpecchioDiagonale1 = True Then
-                m_NumeroSpecchi += 4
                 DisegnaSpecchioDiagonale1()
             End If
         End Set
@@ -149,9 +148,9 @@ Public Class ctrlFoglioDisegnoSimmetria
             SpecchioDiagonale2 = m_SpecchioDiagonale2
         End Get
         Set(ByVal Stato As Boolean)
+            If Stato <> m_SpecchioDiagonale2 Then m_NumeroSpecchi += If(Stato, 8, -8)
             m_SpecchioDiagonale2 = Stato
             If m_SpecchioDiagonale2 = True Then
-                m_NumeroSpecchi += 8
                 DisegnaSpecchioDiagonale2()
             End If
         End Set

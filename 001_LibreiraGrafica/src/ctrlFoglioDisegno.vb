@@ -87,9 +87,10 @@ Public Class ctrlFoglioDisegno
     End Sub
 
     Private Sub DisegnaPunto(ByVal CoordX As Integer, ByVal CoordY As Integer)
-        ' The point is the top-left corner of the dot, so a size of 15 at (100,100) fills 100 to
-        ' 115 on both axes, below and right of the cursor.
-        Foglio.FillEllipse(m_MioPennello, CoordX, CoordY, m_DimensionePennello, m_DimensionePennello)
+        ' The dot is centred on the cursor, as in ctrlFoglioDisegnoSimmetria.
+        Dim RifX As Integer = CoordX - m_DimensionePennello / 2
+        Dim RifY As Integer = CoordY - m_DimensionePennello / 2
+        Foglio.FillEllipse(m_MioPennello, RifX, RifY, m_DimensionePennello, m_DimensionePennello)
     End Sub
 
 End Class
