@@ -40,10 +40,11 @@ Public Class ProveLibreiraGrafica
         Premi(Foglio, D - Punto.X, D - Punto.Y)
         Assert.NotEqual(Color.Blue.ToArgb, Colore(Foglio, D - Punto.X, D - Punto.Y))
 
-        'ogni punto e le sue immagini in ciascuno specchio acceso, finché non ne nascono di nuove
+        'il punto e le sue immagini negli specchi accesi: due passi bastano, perché ogni
+        'simmetria del quadrato è il prodotto di al più due specchi
         Premi(Foglio, Punto.X, Punto.Y)
         Dim Copie As New List(Of Point) From {Punto}
-        For i As Integer = 0 To 7
+        For i As Integer = 1 To 2
             For Each P As Point In Copie.ToArray
                 If (Specchi And 1) <> 0 Then Copie.Add(New Point(P.X, D - P.Y))
                 If (Specchi And 2) <> 0 Then Copie.Add(New Point(D - P.X, P.Y))
