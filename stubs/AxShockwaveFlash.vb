@@ -90,8 +90,10 @@ Namespace AxShockwaveFlashObjects
             For n As Integer = 1 To QuantiPosti
                 Dim Riquadro As Rectangle = Posto(n)
                 Dim Colore As Color = IIf(m_Colori(n).IsEmpty, Color.White, m_Colori(n))
-                e.Graphics.FillRectangle(New SolidBrush(Colore), Riquadro)
-                e.Graphics.DrawRectangle(New Pen(Color.Black, IIf(m_Trovati(n), 5, 1)), Riquadro)
+                Using Pennello As New SolidBrush(Colore), Penna As New Pen(Color.Black, IIf(m_Trovati(n), 5, 1))
+                    e.Graphics.FillRectangle(Pennello, Riquadro)
+                    e.Graphics.DrawRectangle(Penna, Riquadro)
+                End Using
                 e.Graphics.DrawString(n.ToString & IIf(m_Trovati(n), " trovato", ""), Me.Font, Brushes.Black, Riquadro.X + 4, Riquadro.Y + 4)
             Next
         End Sub
