@@ -84,6 +84,14 @@ Public Class ProveLibreiraGrafica
         Premi(Foglio, 100, 200)
         Assert.Equal(Color.Blue.ToArgb, Colore(Foglio, 100, D - 200))
         Assert.Equal(Color.Yellow.ToArgb, Colore(Foglio, D - 100, 200))
+
+        'dopo un cambio di misura il foglio nuovo prende la misura del controllo
+        For Each Controllo As Control In New Control() {Foglio, New ctrlFoglioDisegno}
+            Controllo.SuspendLayout()
+            Controllo.Size = New Size(D \ 2, D \ 2)
+            CallByName(Controllo, "NuovoFoglio", CallType.Method, Color.White)
+            Assert.Equal(Controllo.Size, CType(Controllo.Controls("PictureBoxFoglio"), PictureBox).Image.Size)
+        Next
     End Sub
 
     <Fact>

@@ -20,7 +20,7 @@ Public Class ctrlFoglioDisegnoSimmetria
     'colore del pennello (di default è blu):
     Private m_ColorePennello As Color = Color.Blue
     'Pennello (di default è blu):
-    Private m_MioPennello As Brush = Brushes.Blue
+    Private m_MioPennello As Brush = New SolidBrush(Color.Blue)
     'Proprietà che permette di settare se usare o meno lo specchio orizzontale.
     Private m_SpecchioOrizzontale As Boolean = False
     'Proprietà che permette di settare se usare o meno lo specchio verticale.
@@ -59,6 +59,7 @@ Public Class ctrlFoglioDisegnoSimmetria
         Set(ByVal Colore As Color)
             m_ColorePennello = Colore
             'imposta anche l'oggetto pennello
+            m_MioPennello.Dispose()
             m_MioPennello = New System.Drawing.SolidBrush(m_ColorePennello)
         End Set
     End Property
@@ -96,6 +97,7 @@ Public Class ctrlFoglioDisegnoSimmetria
         'che rappresenta lo specchio verticale.
         Dim MiaPenna As New Pen(Color.LightGray, 2)
         Foglio.DrawLine(MiaPenna, MezzaDimensioneFoglio, 0, MezzaDimensioneFoglio, DimensioneFoglio)
+        MiaPenna.Dispose()
     End Sub
 
 
@@ -118,6 +120,7 @@ Public Class ctrlFoglioDisegnoSimmetria
         'che rappresenta lo specchio orizzontale.
         Dim MiaPenna As New Pen(Color.LightGray, 2)
         Foglio.DrawLine(MiaPenna, 0, MezzaDimensioneFoglio, DimensioneFoglio, MezzaDimensioneFoglio)
+        MiaPenna.Dispose()
     End Sub
 
 
@@ -140,6 +143,7 @@ Public Class ctrlFoglioDisegnoSimmetria
         'che rappresenta lo specchio diagonale1.
         Dim MiaPenna As New Pen(Color.LightGray, 2)
         Foglio.DrawLine(MiaPenna, DimensioneFoglio, 0, 0, DimensioneFoglio)
+        MiaPenna.Dispose()
     End Sub
 
     Public Property SpecchioDiagonale2() As Boolean
@@ -161,6 +165,7 @@ Public Class ctrlFoglioDisegnoSimmetria
         'che rappresenta lo specchio diagonale2.
         Dim MiaPenna As New Pen(Color.LightGray, 2)
         Foglio.DrawLine(MiaPenna, 0, 0, DimensioneFoglio, DimensioneFoglio)
+        MiaPenna.Dispose()
     End Sub
 
     Public Sub SalvaImmagine(ByVal Percorso As String)
@@ -168,6 +173,7 @@ Public Class ctrlFoglioDisegnoSimmetria
         'Deve riscalare l'immagine a 400 pixel x 400 pixel
         MiniatureBitmap400 = PictureBoxFoglio.Image.GetThumbnailImage(400, 400, Nothing, Nothing)
         MiniatureBitmap400.Save(Percorso, System.Drawing.Imaging.ImageFormat.Png)
+        MiniatureBitmap400.Dispose()
     End Sub
 
 
@@ -180,16 +186,20 @@ Public Class ctrlFoglioDisegnoSimmetria
         m_SpecchioVerticale = False
         m_SpecchioDiagonale1 = False
         m_SpecchioDiagonale2 = False
-        'ridimensiona la bitmap
-        m_MiaBitmap = New Bitmap(PictureBoxFoglio.Width, PictureBoxFoglio.Height)
+        Dim VecchiaBitmap As Bitmap = m_MiaBitmap
         PictureBoxFoglio.Width = Me.Width
         PictureBoxFoglio.Height = Me.Height
+        'ridimensiona la bitmap
+        m_MiaBitmap = New Bitmap(PictureBoxFoglio.Width, PictureBoxFoglio.Height)
         ' This creates a new Graphics, so settings made on the previous one, such as
         ' SmoothingMode, are lost here.
+        If Foglio IsNot Nothing Then Foglio.Dispose()
         Foglio = Graphics.FromImage(m_MiaBitmap)
         Foglio.FillRectangle(MioPennello, 0, 0, Me.Width, Me.Height)
         Foglio.DrawImage(m_MiaBitmap, 0, 0)
         PictureBoxFoglio.Image = m_MiaBitmap
+        VecchiaBitmap.Dispose()
+        MioPennello.Dispose()
         ' Only the width is used. Every mirror formula treats the sheet as square with side
         ' DimensioneFoglio.
         DimensioneFoglio = PictureBoxFoglio.Width
@@ -365,6 +375,7 @@ Public Class ctrlFoglioDisegnoSimmetria
         For CoordX As Integer = 0 To DimensioneFoglio Step SpaziatureQuadretti
             Foglio.DrawLine(MioPennello1, CoordX, 0, CoordX, DimensioneFoglio)
         Next
+        MioPennello1.Dispose()
         Foglio.DrawImage(m_MiaBitmap, 0, 0)
         PictureBoxFoglio.Image = m_MiaBitmap
     End Sub

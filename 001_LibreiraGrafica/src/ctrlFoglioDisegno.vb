@@ -11,7 +11,7 @@ Public Class ctrlFoglioDisegno
     ''' <summary>
     ''' Must match m_ColorePennello. Only the ColorePennello setter keeps the two in step.
     ''' </summary>
-    Private m_MioPennello As Brush = Brushes.Blue
+    Private m_MioPennello As Brush = New SolidBrush(Color.Blue)
 
     ''' <summary>
     ''' InitializeComponent must run before NuovoFoglio, which uses PictureBoxFoglio.
@@ -32,6 +32,7 @@ Public Class ctrlFoglioDisegno
         End Get
         Set(ByVal Value As Color)
             m_ColorePennello = Value
+            m_MioPennello.Dispose()
             m_MioPennello = New SolidBrush(m_ColorePennello)
         End Set
     End Property
@@ -51,17 +52,19 @@ Public Class ctrlFoglioDisegno
         ' NuovoFoglio, which the constructor runs.
         MiaBitmapMiniatura = PictureBoxFoglio.Image.GetThumbnailImage(400, 400, Nothing, IntPtr.Zero)
         MiaBitmapMiniatura.Save(Percorso, System.Drawing.Imaging.ImageFormat.Png)
+        MiaBitmapMiniatura.Dispose()
     End Sub
 
     Public Sub NuovoFoglio(ByVal QualeColore As Color)
         Dim MioSfondo As New SolidBrush(QualeColore)
-        ' The bitmap takes the picture box's size before the picture box is resized to the control
-        ' below.
-        m_MiaBitmap = New Bitmap(PictureBoxFoglio.Width, PictureBoxFoglio.Height)
+        Dim VecchiaBitmap As Bitmap = m_MiaBitmap
         PictureBoxFoglio.Width = Me.Width
         PictureBoxFoglio.Height = Me.Height
+        ' The bitmap takes the picture box's size once the picture box is resized to the control.
+        m_MiaBitmap = New Bitmap(PictureBoxFoglio.Width, PictureBoxFoglio.Height)
         ' .............................................
         ' ... imposto foglio su bitmap
+        If Foglio IsNot Nothing Then Foglio.Dispose()
         Foglio = Graphics.FromImage(m_MiaBitmap)
         ' .............................................
         ' ... disegno rettangolo di sfondo
@@ -69,6 +72,8 @@ Public Class ctrlFoglioDisegno
         Foglio.DrawImage(m_MiaBitmap, 0, 0)
         '  ------------------------------------------
         PictureBoxFoglio.Image = m_MiaBitmap
+        VecchiaBitmap.Dispose()
+        MioSfondo.Dispose()
     End Sub
 
     Private Sub PictureBoxFoglio_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxFoglio.MouseDown
