@@ -365,17 +365,17 @@ Public Class ctrlFoglioDisegnoSimmetria
 
     Public Sub FoglioAQuadretti()
         'questa funzione disegna un foglio di carta a quadretti
-        Dim MioPennello1 As New Pen(Color.FromArgb(100, Color.Black))
+        Dim MiaPenna As New Pen(Color.FromArgb(100, Color.Black))
         ' With a 700 sheet the spacing is 35, which gives 21 lines each way. Below 11 pixels the
         ' spacing rounds to 0, and a Step of 0 never advances the loop.
         Dim SpaziatureQuadretti As Integer = DimensioneFoglio / 20
         For CoordY As Integer = 0 To DimensioneFoglio Step SpaziatureQuadretti
-            Foglio.DrawLine(MioPennello1, 0, CoordY, DimensioneFoglio, CoordY)
+            Foglio.DrawLine(MiaPenna, 0, CoordY, DimensioneFoglio, CoordY)
         Next
         For CoordX As Integer = 0 To DimensioneFoglio Step SpaziatureQuadretti
-            Foglio.DrawLine(MioPennello1, CoordX, 0, CoordX, DimensioneFoglio)
+            Foglio.DrawLine(MiaPenna, CoordX, 0, CoordX, DimensioneFoglio)
         Next
-        MioPennello1.Dispose()
+        MiaPenna.Dispose()
         Foglio.DrawImage(m_MiaBitmap, 0, 0)
         PictureBoxFoglio.Image = m_MiaBitmap
     End Sub
