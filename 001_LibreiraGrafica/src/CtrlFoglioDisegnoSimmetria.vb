@@ -293,11 +293,9 @@ Public Class ctrlFoglioDisegnoSimmetria
             ' from the top-left corner takes strokes.
             If (CoordX + (DimensioneFoglio - CoordY)) + m_DimensionePennello / 2 <= DimensioneFoglio Then
                 Foglio.FillEllipse(m_MioPennello, RifX, RifY, m_DimensionePennello, m_DimensionePennello)
-                Dim RifYSpecchiata As Integer = RifY
-                Dim RifXSpecchiata As Integer = RifX
                 ' Reflection across y = x only swaps the coordinates, so the arguments are passed
                 ' in swapped order.
-                Foglio.FillEllipse(m_MioPennello, RifYSpecchiata, RifXSpecchiata, m_DimensionePennello, m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifY, RifX, m_DimensionePennello, m_DimensionePennello)
             End If
         End If
         '6) specchio diagonale1 e specchio diagonale2
@@ -311,12 +309,10 @@ Public Class ctrlFoglioDisegnoSimmetria
                 Dim RifYSpecchiata As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
                 Foglio.FillEllipse(m_MioPennello, RifXSpecchiata, RifYSpecchiata, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifYSpecchiata2 As Integer = RifY
-                Dim RifXSpecchiata2 As Integer = RifX
-                Foglio.FillEllipse(m_MioPennello, RifYSpecchiata2, RifXSpecchiata2, m_DimensionePennello, m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifY, RifX, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifYSpecchiata3 As Integer = DimensioneFoglio - (RifXSpecchiata2 + m_DimensionePennello)
-                Dim RifXSpecchiata3 As Integer = DimensioneFoglio - (RifYSpecchiata2 + m_DimensionePennello)
+                Dim RifYSpecchiata3 As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
+                Dim RifXSpecchiata3 As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
                 ' Applying both diagonal reflections gives the point reflection through the centre
                 ' of the sheet.
                 Foglio.FillEllipse(m_MioPennello, RifYSpecchiata3, RifXSpecchiata3, m_DimensionePennello, m_DimensionePennello)
@@ -343,22 +339,20 @@ Public Class ctrlFoglioDisegnoSimmetria
                 Dim RifXSpecchiata As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
                 Foglio.FillEllipse(m_MioPennello, RifYSpecchiata, RifXSpecchiata, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifYSpecchiata2 As Integer = RifY
-                Dim RifXSpecchiata2 As Integer = RifX
-                Foglio.FillEllipse(m_MioPennello, RifYSpecchiata2, RifXSpecchiata2, m_DimensionePennello, m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifY, RifX, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifYSpecchiata3 As Integer = DimensioneFoglio - (RifXSpecchiata2 + m_DimensionePennello)
-                Dim RifXSpecchiata3 As Integer = DimensioneFoglio - (RifYSpecchiata2 + m_DimensionePennello)
+                Dim RifYSpecchiata3 As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
+                Dim RifXSpecchiata3 As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
                 Foglio.FillEllipse(m_MioPennello, RifYSpecchiata3, RifXSpecchiata3, m_DimensionePennello, m_DimensionePennello)
 
 
-                Dim RifX2_2 As Integer = MezzaDimensioneFoglio + (MezzaDimensioneFoglio - RifYSpecchiata2) - m_DimensionePennello
+                Dim RifX2_2 As Integer = MezzaDimensioneFoglio + (MezzaDimensioneFoglio - RifY) - m_DimensionePennello
                 'il 1 che sta ad indicare la "y" è riferito a del primo RifY (con gli 2)
-                Foglio.FillEllipse(m_MioPennello, RifX2_2, RifXSpecchiata2, m_DimensionePennello, m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifX2_2, RifX, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifY2_2 As Integer = MezzaDimensioneFoglio + (MezzaDimensioneFoglio - RifXSpecchiata2) - m_DimensionePennello
+                Dim RifY2_2 As Integer = MezzaDimensioneFoglio + (MezzaDimensioneFoglio - RifX) - m_DimensionePennello
                 'il 1 che sta ad indicare la "y" è riferito a del primo RifY (con gli 2)
-                Foglio.FillEllipse(m_MioPennello, RifYSpecchiata2, RifY2_2, m_DimensionePennello, m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifY, RifY2_2, m_DimensionePennello, m_DimensionePennello)
             End If
         End If
     End Sub
