@@ -311,11 +311,11 @@ Public Class ctrlFoglioDisegnoSimmetria
 
                 Foglio.FillEllipse(m_MioPennello, RifY, RifX, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifYSpecchiata3 As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
-                Dim RifXSpecchiata3 As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
+                Dim RifXSpecchiata2 As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
+                Dim RifYSpecchiata2 As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
                 ' Applying both diagonal reflections gives the point reflection through the centre
                 ' of the sheet.
-                Foglio.FillEllipse(m_MioPennello, RifYSpecchiata3, RifXSpecchiata3, m_DimensionePennello, m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifXSpecchiata2, RifYSpecchiata2, m_DimensionePennello, m_DimensionePennello)
             End If
         End If
 
@@ -335,15 +335,15 @@ Public Class ctrlFoglioDisegnoSimmetria
 
                 Foglio.FillEllipse(m_MioPennello, RifX, RifY, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifYSpecchiata As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
-                Dim RifXSpecchiata As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
-                Foglio.FillEllipse(m_MioPennello, RifYSpecchiata, RifXSpecchiata, m_DimensionePennello, m_DimensionePennello)
+                Dim RifXSpecchiata As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
+                Dim RifYSpecchiata As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifXSpecchiata, RifYSpecchiata, m_DimensionePennello, m_DimensionePennello)
 
                 Foglio.FillEllipse(m_MioPennello, RifY, RifX, m_DimensionePennello, m_DimensionePennello)
 
-                Dim RifYSpecchiata3 As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
-                Dim RifXSpecchiata3 As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
-                Foglio.FillEllipse(m_MioPennello, RifYSpecchiata3, RifXSpecchiata3, m_DimensionePennello, m_DimensionePennello)
+                Dim RifXSpecchiata2 As Integer = DimensioneFoglio - (RifX + m_DimensionePennello)
+                Dim RifYSpecchiata2 As Integer = DimensioneFoglio - (RifY + m_DimensionePennello)
+                Foglio.FillEllipse(m_MioPennello, RifXSpecchiata2, RifYSpecchiata2, m_DimensionePennello, m_DimensionePennello)
 
 
                 Dim RifX2_2 As Integer = MezzaDimensioneFoglio + (MezzaDimensioneFoglio - RifY) - m_DimensionePennello
