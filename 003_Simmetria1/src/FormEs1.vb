@@ -97,7 +97,7 @@ Public Class FormEs1
         Colori(6) = "FF99FF"
 
         For k = 1 To 6
-            AxShockwaveFlash1.SetVariable("QualeOggetto", Posti(k).ToString.Trim)
+            AxShockwaveFlash1.SetVariable("QualeOggetto", Posti(k).ToString)
             AxShockwaveFlash1.SetVariable("TestoColore.QualeColore", Colori(k))
         Next
     End Sub
@@ -117,7 +117,7 @@ Public Class FormEs1
         For i = 1 To 6
             ' Posti holds distinct values, so at most one shape matches a click.
             If CInt(Quale) = Posti(i) Then
-                AxShockwaveFlash1.SetVariable("QualeOggetto", Posti(i).ToString.Trim & "s")
+                AxShockwaveFlash1.SetVariable("QualeOggetto", Posti(i).ToString & "s")
                 AxShockwaveFlash1.SetVariable("TestoColore.QualeColore", Colori(i))
                 CtrlEsattiErratiVerticale1.Esatto()
                 QuanteFormeFatte += 1
